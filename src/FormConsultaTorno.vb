@@ -214,7 +214,7 @@ Public Class FormConsultaTorno
                 Await conn.OpenAsync()
                 ' The column names here must match those used in ConfiguraDatagridview and the
                 ' hidden Código cell read for tID.
-                Dim sql As String = "SELECT [Código], Item, OP, [Ø], Pega, [PRESSAO PLACA], [RPM MÁX], PESO, [Nº MAQ], ESPECIAL, COMPONENTES, PONTO, [PRESSAO PONTO], DATA, RESP, OBS, MAQ, [COD UNIMIL] FROM Torno ORDER BY Item"
+                Dim sql As String = "SELECT [Código], Item, OP, [Ø], Pega, [PRESSAO PLACA], [RPM MÁX], PESO, [Nº MAQ], ESPECIAL, COMPONENTES, PONTO, [PRESSAO PONTO], DATA, RESP, OBS, MAQ, [COD NORMELIN] FROM Torno ORDER BY Item"
 
                 Using adapter As New OleDbDataAdapter(sql, conn)
                     Using dataTable As New DataTable()
