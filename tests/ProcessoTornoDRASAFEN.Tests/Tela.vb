@@ -127,15 +127,17 @@ Friend Module Tela
         GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(alvo, {EventArgs.Empty})
     End Sub
 
+    Public BancoUsuarios As String
+
     ''' <summary>
     ''' Points the program at new test databases: the active user admin (password segredo, name
     ''' Ana Souza), the inactive user pedro (password outra) and the given Torno rows.
     ''' </summary>
     Public Function PrepararBancos(ParamArray torno As String()) As String
-        Dim usuarios = NovoBanco("Usuarios",
+        BancoUsuarios = NovoBanco("Usuarios",
             "INSERT INTO Usuarios (login, senha, nome, ativo, administrador) VALUES " &
             "('admin', '" & SenhaCriptografada("segredo") & "', 'Ana Souza', 'S', 'S'), ('pedro', '" & SenhaCriptografada("outra") & "', 'Pedro Lima', 'N', 'N')")
-        ControleAcesso.conn = "Provider=Microsoft.Jet.OleDb.4.0; Data Source=" & usuarios & ";Jet OLEDB:Database Password=x"
+        ControleAcesso.conn = "Provider=Microsoft.Jet.OleDb.4.0; Data Source=" & BancoUsuarios & ";Jet OLEDB:Database Password=x"
         Dim bancoTorno = NovoBanco("Cadastro de Castanhas Torno", torno)
         ConexaoTorno.connT = "Provider=Microsoft.Jet.OleDb.4.0; Data Source=" & bancoTorno & ";Jet OLEDB:Database Password=x"
         ConexaoTorno.pasta = Path.GetDirectoryName(bancoTorno)

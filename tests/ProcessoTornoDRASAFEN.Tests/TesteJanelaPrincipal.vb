@@ -61,7 +61,7 @@ Public Class TesteJanelaPrincipal
                    PrepararBancos()
                    Dim principal = AbrirPrincipal()
                    For Each nome In {"btnConsultarDRASAFEN", "btnCadastroTorno", "btnCadastroDRASAFEN"}
-                       Respondendo(Sub() Clicar(Controle(Of Control)(principal, nome)))
+                       Clicar(Controle(Of Control)(principal, nome))
                    Next
                    Assert.Equal({"Não disponível no momento", "Não disponível no momento", "Não disponível no momento"}, Mensagens)
                    Assert.Null(Controle(Of Panel)(principal, "PanelMeio").Controls.OfType(Of Form).FirstOrDefault())

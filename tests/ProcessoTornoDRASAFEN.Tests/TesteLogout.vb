@@ -33,7 +33,7 @@ Public Class TesteLogout
         For Each arquivo In Directory.GetFiles(Path.GetDirectoryName(GetType(Form1).Assembly.Location))
             File.Copy(arquivo, Path.Combine(pasta, Path.GetFileName(arquivo)))
         Next
-        File.Copy(ControleAcesso.conn.Split({"Data Source="}, StringSplitOptions.None)(1).Split(";"c)(0), Path.Combine(pasta, "Banco", "Usuarios.accdb"))
+        File.Copy(BancoUsuarios, Path.Combine(pasta, "Banco", "Usuarios.accdb"))
         File.Copy(banco, Path.Combine(pasta, "Banco", "Cadastro de Castanhas Torno.accdb"))
         Dim programa = Path.Combine(pasta, "ProcessoTornoDRASAFEN.exe")
         Dim primeiro = Process.Start(New ProcessStartInfo("mono", """" & programa & """") With {.UseShellExecute = False})

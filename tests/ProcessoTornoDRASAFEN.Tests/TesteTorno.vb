@@ -32,6 +32,7 @@ Public Class TesteTorno
                    Assert.Equal("Pressao da Placa", grade.Columns("PRESSAO PLACA").HeaderText)
                    Executar(banco, "INSERT INTO Torno (Item, OP) VALUES ('0050', '5')")
                    Assert.True(Esperar(Function() Itens(grade).SequenceEqual({"0050", "A100", "B200"})))
+                   Assert.Empty(Mensagens)
                End Sub)
     End Sub
 
@@ -116,8 +117,8 @@ Public Class TesteTorno
         NaTela(Sub()
                    PrepararBancos()
                    Dim consulta = AbrirConsulta(0).FindForm()
-                   Respondendo(Sub() Clicar(Controle(Of Button)(consulta, "btnEditar")))
-                   Respondendo(Sub() Clicar(Controle(Of Button)(consulta, "btnApagar")))
+                   Clicar(Controle(Of Button)(consulta, "btnEditar"))
+                   Clicar(Controle(Of Button)(consulta, "btnApagar"))
                    Assert.Equal({"Selecione um item para editar.", "Selecione um item para apagar."}, Mensagens)
                End Sub)
     End Sub
