@@ -174,13 +174,13 @@ Friend Module Tela
         End Using
     End Function
 
-    ''' <summary>Opens the main window as the program does, logging in as login/senha.</summary>
-    Public Function AbrirPrincipal(Optional login As String = "admin", Optional senha As String = "segredo") As Form1
+    ''' <summary>Opens the main window as the program does, logging in as admin.</summary>
+    Public Function AbrirPrincipal() As Form1
         Dim principal As New Form1()
         Respondendo(Sub() principal.Show(),
                     Sub(f)
-                        Controle(Of TextBox)(f, "txtLogin").Text = login
-                        Controle(Of TextBox)(f, "txtSenha").Text = senha
+                        Controle(Of TextBox)(f, "txtLogin").Text = "admin"
+                        Controle(Of TextBox)(f, "txtSenha").Text = "segredo"
                         Clicar(Controle(Of Button)(f, "btnLogin"))
                     End Sub)
         Return principal
