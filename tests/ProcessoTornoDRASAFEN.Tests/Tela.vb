@@ -127,6 +127,15 @@ Friend Module Tela
         GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(alvo, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>Runs xdotool, which drives the X display as a user's mouse and keyboard do.</summary>
+    Public Function Xdotool(argumentos As String) As String
+        Using processo = Process.Start(New ProcessStartInfo("xdotool", argumentos) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Dim saida = processo.StandardOutput.ReadToEnd()
+            processo.WaitForExit()
+            Return saida.Trim()
+        End Using
+    End Function
+
     Public BancoUsuarios As String
 
     ''' <summary>

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 Public Class TesteJanelaPrincipal
 
     <Fact>
@@ -69,21 +67,44 @@ Public Class TesteJanelaPrincipal
     End Sub
 
     <Fact>
-    Public Sub ArrastarPelaBarraDeTituloNaoFechaAJanela()
+    Public Sub ArrastarPelaBarraDeTituloMoveAJanelaComOPonteiro()
         NaTela(Sub()
                    PrepararBancos()
-                   Dim moverMouse = GetType(Control).GetMethod("OnMouseMove", BindingFlags.Instance Or BindingFlags.NonPublic)
-                   Dim arraste As New MouseEventArgs(MouseButtons.Left, 0, 10, 10, 0)
-                   Dim login As New FormLogin()
-                   Respondendo(Sub() login.ShowDialog(),
+                   Respondendo(Sub() Call New FormLogin().ShowDialog(),
                                Sub(f)
-                                   moverMouse.Invoke(Controle(Of Control)(f, "BarraTitulo"), {arraste})
-                                   Assert.True(f.Visible)
-                                   f.Close()
+                                   Try
+                                       ArrastarPor(Controle(Of Control)(f, "BarraTitulo"))
+                                   Finally
+                                       f.Close()
+                                   End Try
                                End Sub)
-                   Dim principal = AbrirPrincipal()
-                   moverMouse.Invoke(Controle(Of Control)(principal, "PanelBarraTitulo"), {arraste})
-                   Assert.True(principal.Visible)
+                   ArrastarPor(Controle(Of Control)(AbrirPrincipal(), "PanelBarraTitulo"))
                End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Drags the window by barra as a user does, with xdotool on another thread while the UI thread
+    ''' takes the events: the window follows the pointer's travel after the first move with the left
+    ''' button held; a move with no button held then leaves it where it is.
+    ''' </summary>
+    Private Shared Sub ArrastarPor(barra As Control)
+        Dim janela = barra.FindForm()
+        Dim ultimoPonto As Point
+        AddHandler barra.MouseMove, Sub(s, e) ultimoPonto = barra.PointToScreen(e.Location)
+        Dim inicio = janela.Location
+        Dim ponto = barra.PointToScreen(New Point(20, 10))
+        Dim arraste = Task.Run(Sub()
+                                   Xdotool($"mousemove --sync {ponto.X} {ponto.Y} mousedown 1 mousemove --sync {ponto.X + 5} {ponto.Y + 5}")
+                                   ' Gives the UI thread time to take the first move, which starts the drag.
+                                   Threading.Thread.Sleep(500)
+                                   Xdotool($"mousemove --sync {ponto.X + 95} {ponto.Y + 55} sleep 0.3 mouseup 1")
+                               End Sub)
+        Assert.True(Esperar(Function() arraste.IsCompleted AndAlso janela.Location = inicio + New Size(90, 50)), "A janela ficou em " & janela.Location.ToString())
+
+        Dim solto = New Point(ponto.X + 120, ponto.Y + 60)
+        Dim semBotao = Task.Run(Sub() Xdotool($"mousemove --sync {solto.X} {solto.Y}"))
+        Assert.True(Esperar(Function() semBotao.IsCompleted AndAlso ultimoPonto = solto))
+        Assert.Equal(inicio + New Size(90, 50), janela.Location)
+        Assert.True(janela.Visible)
     End Sub
 End Class

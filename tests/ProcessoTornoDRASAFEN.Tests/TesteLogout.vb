@@ -6,14 +6,6 @@ Imports System.IO
 ''' </summary>
 Public Class TesteLogout
 
-    Private Shared Function Xdotool(argumentos As String) As String
-        Using processo = Process.Start(New ProcessStartInfo("xdotool", argumentos) With {.UseShellExecute = False, .RedirectStandardOutput = True})
-            Dim saida = processo.StandardOutput.ReadToEnd()
-            processo.WaitForExit()
-            Return saida.Trim()
-        End Using
-    End Function
-
     Private Shared Function Janela(titulo As String) As String
         Dim relogio = Stopwatch.StartNew()
         Dim achada = ""
