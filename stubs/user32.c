@@ -31,6 +31,11 @@ void SendMessage(Window hWnd, int wMsg, int wParam, int lParam)
     if (!display && !(display = XOpenDisplay(NULL)))
         return;
 
+    root = DefaultRootWindow(display);
+    if (!XQueryPointer(display, root, &root, &child, &startX, &startY, &windowX, &windowY, &buttons)
+        || !(buttons & Button1Mask))
+        return;
+
     /* The top-level window is the one whose parent is the root. */
     while (XQueryTree(display, window, &root, &parent, &children, &count)) {
         if (children)
@@ -39,10 +44,6 @@ void SendMessage(Window hWnd, int wMsg, int wParam, int lParam)
             break;
         window = parent;
     }
-
-    if (!XQueryPointer(display, root, &root, &child, &startX, &startY, &windowX, &windowY, &buttons)
-        || !(buttons & Button1Mask))
-        return;
     XGetWindowAttributes(display, window, &attributes);
     lastX = startX;
     lastY = startY;

@@ -91,7 +91,7 @@ Public Class TesteJanelaPrincipal
         Dim janela = barra.FindForm()
         Dim ultimoPonto As Point
         AddHandler barra.MouseMove, Sub(s, e) ultimoPonto = barra.PointToScreen(e.Location)
-        Dim inicio = janela.Location
+        Dim destino = janela.Location + New Size(90, 50)
         Dim ponto = barra.PointToScreen(New Point(20, 10))
         Dim arraste = Task.Run(Sub()
                                    Xdotool($"mousemove --sync {ponto.X} {ponto.Y} mousedown 1 mousemove --sync {ponto.X + 5} {ponto.Y + 5}")
@@ -99,12 +99,12 @@ Public Class TesteJanelaPrincipal
                                    Threading.Thread.Sleep(500)
                                    Xdotool($"mousemove --sync {ponto.X + 95} {ponto.Y + 55} sleep 0.3 mouseup 1")
                                End Sub)
-        Assert.True(Esperar(Function() arraste.IsCompleted AndAlso janela.Location = inicio + New Size(90, 50)), "A janela ficou em " & janela.Location.ToString())
+        Assert.True(Esperar(Function() arraste.IsCompleted AndAlso janela.Location = destino), "A janela ficou em " & janela.Location.ToString())
 
         Dim solto = New Point(ponto.X + 120, ponto.Y + 60)
         Dim semBotao = Task.Run(Sub() Xdotool($"mousemove --sync {solto.X} {solto.Y}"))
         Assert.True(Esperar(Function() semBotao.IsCompleted AndAlso ultimoPonto = solto))
-        Assert.Equal(inicio + New Size(90, 50), janela.Location)
+        Assert.Equal(destino, janela.Location)
         Assert.True(janela.Visible)
     End Sub
 End Class
