@@ -13,6 +13,7 @@ Public Class Form1
     End Sub
 
     Private Sub PanelBarraTitulo_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PanelBarraTitulo.MouseMove
+        If e.Button <> MouseButtons.Left Then Return
         ReleaseCapture()
         ' The panel holds mouse capture while pressed. Releasing it first lets the window take the
         ' message below and have the system carry on the drag.
@@ -208,6 +209,7 @@ Public Class Form1
 
     '-----------------------------------------------BOTÃO ESTATICO PERSONALIZADO LOGOFF/LED--------------------------------------------------------------------
     Private Sub label6_MouseMove(sender As Object, e As MouseEventArgs) Handles label6.MouseMove
+        If e.Button <> MouseButtons.Left Then Return
         ReleaseCapture()
         ' Same drag as the title bar. Keep these message values identical to
         ' PanelBarraTitulo_MouseMove so both areas move the window alike.

@@ -13,9 +13,10 @@ Public Class FormCadastroTorno
     Public formConsultaTorno As FormConsultaTorno 'Variavel para conter obj do form principal
 
     ''' <summary>
-    ''' This runs on every mouse move over the bar, not only while a button is held.
+    ''' Drags the form only while the left button is held over the bar.
     ''' </summary>
     Private Sub BarraTitulo_MouseMove(sender As Object, e As MouseEventArgs) Handles BarraTitulo.MouseMove
+        If e.Button <> MouseButtons.Left Then Return
         ReleaseCapture()
         SendMessage(Handle, &H112, &HF012, 0)
     End Sub
@@ -49,6 +50,7 @@ Public Class FormCadastroTorno
     End Sub
 
     Private Sub label6_MouseMove(sender As Object, e As MouseEventArgs) Handles label6.MouseMove
+        If e.Button <> MouseButtons.Left Then Return
         ReleaseCapture()
         SendMessage(Handle, &H112, &HF012, 0)
     End Sub

@@ -10,6 +10,7 @@ Public Class FormEditarTorno
     Private Declare Sub ReleaseCapture Lib "user32.DLL" ()
     Private Declare Sub SendMessage Lib "user32.DLL" (ByVal hWnd As IntPtr, ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As Integer)
     Private Sub BarraTitulo_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles BarraTitulo.MouseMove
+        If e.Button <> MouseButtons.Left Then Return
         ' Lets the borderless form be dragged by its title bar. Capture is released first so the
         ' window move can take over the mouse.
         ReleaseCapture()
@@ -174,6 +175,7 @@ Public Class FormEditarTorno
     ''' Same drag as the title bar, so grabbing the caption text also moves the form.
     ''' </summary>
     Private Sub label6_MouseMove(sender As Object, e As MouseEventArgs) Handles label6.MouseMove
+        If e.Button <> MouseButtons.Left Then Return
         ReleaseCapture()
         SendMessage(Handle, &H112&, &HF012&, 0)
     End Sub

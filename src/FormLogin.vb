@@ -8,6 +8,7 @@ Public Class FormLogin
     Private Const INATIVO As String = "N"
 
     Private Sub BarraTitulo_MouseMove(sender As Object, e As MouseEventArgs) Handles BarraTitulo.MouseMove
+        If e.Button <> MouseButtons.Left Then Return
         ReleaseCapture()
         SendMessage(Handle, &H112&, &HF012&, 0)
     End Sub
@@ -91,6 +92,7 @@ Public Class FormLogin
     End Function
 
     Private Sub label6_MouseMove(sender As Object, e As MouseEventArgs) Handles label6.MouseMove
+        If e.Button <> MouseButtons.Left Then Return
         ReleaseCapture()
         SendMessage(Handle, &H112&, &HF012&, 0)
     End Sub
