@@ -124,14 +124,14 @@ Public Class FormCadastroTorno
 
                 conn.Close()
                 MessageBox.Show("Dados inseridos com sucesso!")
+                LimparCampos()
+                Me.Close()
 
             Catch ex As Exception
+                ' The form stays open with the entered values.
                 MessageBox.Show("ERRO: " & ex.Message)
             End Try
         End Using
-        ' The fields are cleared and the form closes whether or not the insert succeeded.
-        LimparCampos()
-        Me.Close()
     End Sub
 
 End Class

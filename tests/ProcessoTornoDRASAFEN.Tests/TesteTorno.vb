@@ -66,9 +66,15 @@ Public Class TesteTorno
                                    Clicar(cadastrar)
                                    Controle(Of TextBox)(f, "txtOP").Text = "30"
                                    Controle(Of TextBox)(f, "txtCodNormelin").Text = "N9"
+                                   ' An insert that the database refuses leaves the form open with what was typed.
+                                   Executar(banco, "CREATE TRIGGER recusa BEFORE INSERT ON Torno BEGIN SELECT RAISE(ABORT, 'recusado'); END")
+                                   Clicar(cadastrar)
+                                   Assert.True(f.Visible)
+                                   Assert.Equal("D400", Controle(Of TextBox)(f, "txtItem").Text)
+                                   Executar(banco, "DROP TRIGGER recusa")
                                    Clicar(cadastrar)
                                End Sub)
-                   Assert.Equal({"Informe o item.", "Informe a operacao.", "Dados inseridos com sucesso!"}, Mensagens)
+                   Assert.Equal({"Informe o item.", "Informe a operacao.", "ERRO: Abort due to constraint violation" & vbCrLf & "recusado", "Dados inseridos com sucesso!"}, Mensagens)
                    Assert.True(Esperar(Function() grade.Rows.Count = 2))
                    Assert.Equal("Ana Souza|N9|30", Executar(banco, "SELECT RESP || '|' || [COD NORMELIN] || '|' || OP FROM Torno WHERE Item = 'D400'"))
                    Assert.Equal(Date.Now.ToString("dd/MM/yyyy"), CStr(Executar(banco, "SELECT DATA FROM Torno WHERE Item = 'D400'")).Substring(0, 10))
