@@ -106,6 +106,8 @@ Public Class FormConsultaTorno
         End With
     End Sub
     Private Sub txtPesquisa_TextChanged(sender As Object, e As EventArgs) Handles txtPesquisa.TextChanged
+        ' Before the first load there is no table yet; MostrarForm applies the search once it has one.
+        If DatagridViewConsultaTorno.DataSource Is Nothing Then Return
         Dim filtro As String = txtPesquisa.Text.Trim()
         If String.IsNullOrEmpty(filtro) Then
             ' Se o campo de pesquisa estiver vazio, remove o filtro
@@ -230,6 +232,8 @@ Public Class FormConsultaTorno
                         ' This must follow the DataSource assignment, because the columns it looks
                         ' up by name are generated from the query.
                         ConfiguraDatagridview()
+                        ' Applies the search box's text to the new table.
+                        txtPesquisa_TextChanged(txtPesquisa, EventArgs.Empty)
                     End Using
                 End Using
             End Using

@@ -39,17 +39,21 @@ Public Class TesteTorno
     <Fact>
     Public Sub PesquisaFiltraComAspasEPorcentoLiterais()
         NaTela(Sub()
-                   PrepararBancos("INSERT INTO Torno (Item, OP, OBS) VALUES ('A100', '1', '50% mais'), ('B200', '2', '500 pecas'), ('C300', '3', 'd''agua')")
+                   Dim banco = PrepararBancos("INSERT INTO Torno (Item, OP, OBS) VALUES ('A100', '1', '50% mais'), ('B200', '2', '500 pecas'), ('C300', '3', 'd''agua')")
                    Dim grade = AbrirConsulta(3)
                    Dim pesquisa = Controle(Of TextBox)(grade.FindForm(), "txtPesquisa")
                    pesquisa.Text = "50%"
                    Assert.Equal({"A100"}, Itens(grade))
                    pesquisa.Text = "d'ag"
                    Assert.Equal({"C300"}, Itens(grade))
+                   ' The reload that a change in the database brings keeps the search.
+                   Executar(banco, "INSERT INTO Torno (Item, OP, OBS) VALUES ('D400', '4', 'd''agua fria'), ('E500', '5', 'seco')")
+                   Assert.True(Esperar(Function() grade.Rows.Count = 2), String.Join(",", Itens(grade)))
+                   Assert.Equal({"C300", "D400"}, Itens(grade))
                    pesquisa.Text = "[*"
                    Assert.Empty(Itens(grade))
                    pesquisa.Text = ""
-                   Assert.Equal({"A100", "B200", "C300"}, Itens(grade))
+                   Assert.Equal({"A100", "B200", "C300", "D400", "E500"}, Itens(grade))
                End Sub)
     End Sub
 
