@@ -184,7 +184,6 @@ Public Class FormConsultaTorno
             If resposta = DialogResult.Yes Then
                 ApagarItem(tID)
                 MostrarForm()
-                MessageBox.Show("Item apagado com sucesso!")
             End If
         Else
             MessageBox.Show("Selecione um item para apagar.")
@@ -201,6 +200,7 @@ Public Class FormConsultaTorno
                     cmd.Parameters.AddWithValue("@id", id)
                     cmd.ExecuteNonQuery()
                 End Using
+                MessageBox.Show("Item apagado com sucesso!")
             Catch ex As Exception
                 MessageBox.Show("Erro ao apagar o item: " & ex.Message)
             End Try
