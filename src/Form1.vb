@@ -155,7 +155,7 @@ Public Class Form1
         formFilho.FormBorderStyle = FormBorderStyle.None
         formFilho.Dock = DockStyle.Fill
         ' Clear also removes lblHora and lblDiaSemana, which the designer placed on PanelMeio.
-        ' Timer1 still updates them while they are off the panel.
+        ' Timer1 still updates them while they are off the panel; closing the child puts them back.
         PanelMeio.Controls.Clear()
         PanelMeio.Controls.Add(formFilho)
         formFilho.Show()
@@ -199,12 +199,16 @@ Public Class Form1
         If activeButton IsNot Nothing Then
             activeButton.BackColor = Color.FromArgb(51, 51, 51)
         End If
+        ' Puts back the clock that opening the child took off the panel.
+        PanelMeio.Controls.AddRange({lblHora, lblDiaSemana})
     End Sub
     Private Sub FormUsuariosClosed(sender As Object, e As FormClosedEventArgs)
         ' Restaura a cor original do botão quando o formulário filho é fechado
         If activeButton IsNot Nothing Then
             activeButton.BackColor = Color.FromArgb(51, 51, 51)
         End If
+        ' Puts back the clock that opening the child took off the panel.
+        PanelMeio.Controls.AddRange({lblHora, lblDiaSemana})
     End Sub
 
     '-----------------------------------------------BOTÃO ESTATICO PERSONALIZADO LOGOFF/LED--------------------------------------------------------------------
